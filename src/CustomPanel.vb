@@ -27,7 +27,6 @@ Public Class CustomPanel
     Friend Shared Sub PaintFace(ByVal face As Control, ByVal g As Graphics, ByVal backColor2 As Color, ByVal borderColor As Color, _
                                 ByVal curvature As Integer, ByVal mode As LinearGradientMode, ByVal border As BorderStyle)
         Dim bounds As Rectangle = face.ClientRectangle
-        If bounds.Width < 2 Or bounds.Height < 2 Then Exit Sub
         If Not face.Parent Is Nothing Then g.Clear(face.Parent.BackColor)
         bounds.Width -= 1
         bounds.Height -= 1
@@ -52,7 +51,11 @@ Public Class CustomPanel
         End If
         g.SmoothingMode = SmoothingMode.AntiAlias
         g.FillPath(fill, path)
-        If border <> BorderStyle.None Then g.DrawPath(New Pen(borderColor), path)
+        If border <> BorderStyle.None Then
+            Using pen As New Pen(borderColor)
+                g.DrawPath(pen, path)
+            End Using
+        End If
         fill.Dispose()
         path.Dispose()
     End Sub
