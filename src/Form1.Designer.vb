@@ -3,6 +3,11 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
         MyBase.Dispose(disposing)
     End Sub
 

@@ -207,6 +207,9 @@ Public Class Form1
                         Else
                             mOp1 = mOp1 / mOp2
                         End If
+                    Case Else
+                        ' No operator is pending (or only "="), so the new number starts afresh.
+                        mOp1 = mOp2
                 End Select
                 lDisplay.Text = mOp1.ToString
                 ' Allow for repeated calculations.
@@ -218,8 +221,8 @@ Public Class Form1
         mOpPrev = mOpFlag
         ' These two keys are matched by Name because their Text is not the operator character;
         ' CustomLabel15 shows "x" and CustomLabel16 shows a Symbol-font glyph. Every other
-        ' sender's Text is stored as the operator, so "=" from CustomLabel17 becomes mOpFlag and
-        ' matches no arithmetic case on the next press.
+        ' sender's Text is stored as the operator, so "=" from CustomLabel17 becomes mOpFlag, and
+        ' on the next press the number typed after it is taken as the new first operand.
         If chosen.Name = "CustomLabel16" Then
             mOpFlag = "/"
         ElseIf chosen.Name = "CustomLabel15" Then
@@ -299,9 +302,8 @@ Public Class Form1
         End Select
         ' This uses the two stored operands. For example, 200 + 15 % gives mOp1 = 200 and mOp2 =
         ' 15, and 200 * 15 / 100 = 30. The result then counts as a typed operand, so a following
-        ' operator uses it as mOp2.
-        mOp1 = mOp1 * mOp2 / 100
-        lDisplay.Text = mOp1.ToString
+        ' operator uses it as mOp2 and mOp1 keeps the 200.
+        lDisplay.Text = (mOp1 * mOp2 / 100).ToString
         mNumOps = 1
         mLastInput = Operation.Operand
     End Sub
@@ -345,8 +347,7 @@ Public Class Form1
                 ' Get (or re-get) the second operand.
                 mOp2 = Double.Parse(lDisplay.Text)
         End Select
-        mOp1 = 1 / mOp1 + mOp2
-        lDisplay.Text = mOp1.ToString
+        lDisplay.Text = (1 / Double.Parse(lDisplay.Text)).ToString
         mNumOps = 1
         mAllowBackSpace = False
         mLastInput = Operation.Operand
@@ -392,8 +393,7 @@ Public Class Form1
                 ' Get (or re-get) the second operand.
                 mOp2 = Double.Parse(lDisplay.Text)
         End Select
-        mOp1 = Math.Sqrt(mOp1 + mOp2)
-        lDisplay.Text = mOp1.ToString
+        lDisplay.Text = Math.Sqrt(Double.Parse(lDisplay.Text)).ToString
         mNumOps = 1
         mLastInput = Operation.Operand
     End Sub
@@ -574,9 +574,7 @@ Public Class Form1
 
         mAllowBackSpace = False
         ' Set the display to the value stored in memory.
-        If mLastInput <> Operation.Operand Then
-            lDisplay.Text = "0"
-        End If
+        lDisplay.Text = "0"
         ' The recalled value goes through FormatEditField, so the same font-size rule applies to
         ' it.
         FormatEditField(memoryValue.ToString)
@@ -675,10 +673,10 @@ Public Class Form1
             Me.TransparencyKey = newbmp.GetPixel(1, 1)
             resStream.Close()
         End If
-        Dim newTime As String = System.DateTime.Now.ToShortTimeString
-        ' The last three characters of the short time are dropped; "10:45 PM" becomes "10:45". The
-        ' string must be at least three characters long, or Substring throws.
-        newTime = newTime.Substring(0, newTime.Length - 3)
+        ' The short time is shown without its AM/PM designator; "10:45 PM" becomes "10:45", and a
+        ' 24-hour "22:45" is left whole.
+        Dim newTime As String = System.DateTime.Now.ToString(System.Globalization.DateTimeFormatInfo.CurrentInfo.ShortTimePattern.Replace("tt", ""))
+        newTime = newTime.Trim()
         Label2.Text = newTime
     End Sub
 
@@ -732,14 +730,15 @@ Public Class Form1
 
         Dim newdate As String = System.DateTime.Now.ToLongDateString
         e.Graphics.DrawString(newdate, myFont, Brushes.White, 52, 459)
+        myFont.Dispose()
 
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim newTime As String = System.DateTime.Now.ToShortTimeString
+        Dim newTime As String = System.DateTime.Now.ToString(System.Globalization.DateTimeFormatInfo.CurrentInfo.ShortTimePattern.Replace("tt", ""))
         ' This is the same trim as at load, so the clock keeps its format on every one-second
         ' tick.
-        newTime = newTime.Substring(0, newTime.Length - 3)
+        newTime = newTime.Trim()
         Label2.Text = newTime
     End Sub
 
