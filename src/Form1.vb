@@ -379,7 +379,6 @@ Public Class Form1
         CustomLabel30.Visible = False
 
         mAllowBackSpace = False
-        Dim chosen As CustomLabel = sender
 
         ' Calculate the square root of the current operand.
         If mLastInput = Operation.Operand Then
@@ -661,7 +660,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim thisAssembly As Assembly = Assembly.GetEntryAssembly()
-        Dim resourceName As String = thisAssembly.GetName().Name.ToString
+        Dim resourceName As String = thisAssembly.GetName().Name
         Dim resStream As Stream = thisAssembly.GetManifestResourceStream(resourceName & ".CalcNewWindow2.bmp")
         If Not resStream Is Nothing Then
             Dim newbmp As New Bitmap(resStream)
@@ -770,45 +769,30 @@ Public Class Form1
         End If
 
         If CStr(e.KeyChar) = "+" Then
-            Dim tmp As MouseEventArgs
-            Dim tmpObj As Object
-            tmpObj = CustomLabel13
             ' The "+" key is passed as the sender so that CalcRes_Click reads the operator from
             ' its Text, exactly as a mouse press would. The event argument is Nothing, which
             ' CalcRes_Click does not read.
-            CalcRes_Click(tmpObj, tmp)
+            CalcRes_Click(CustomLabel13, Nothing)
             e.Handled = True
         End If
 
         If CStr(e.KeyChar) = "-" Then
-            Dim tmp As MouseEventArgs
-            Dim tmpObj As Object
-            tmpObj = CustomLabel14
-            CalcRes_Click(tmpObj, tmp)
+            CalcRes_Click(CustomLabel14, Nothing)
             e.Handled = True
         End If
 
         If CStr(e.KeyChar) = "/" Then
-            Dim tmp As MouseEventArgs
-            Dim tmpObj As Object
-            tmpObj = CustomLabel16
-            CalcRes_Click(tmpObj, tmp)
+            CalcRes_Click(CustomLabel16, Nothing)
             e.Handled = True
         End If
 
         If CStr(e.KeyChar) = "*" Then
-            Dim tmp As MouseEventArgs
-            Dim tmpObj As Object
-            tmpObj = CustomLabel15
-            CalcRes_Click(tmpObj, tmp)
+            CalcRes_Click(CustomLabel15, Nothing)
             e.Handled = True
         End If
 
         If CStr(e.KeyChar) = "=" Then
-            Dim tmp As MouseEventArgs
-            Dim tmpObj As Object
-            tmpObj = CustomLabel17
-            CalcRes_Click(tmpObj, tmp)
+            CalcRes_Click(CustomLabel17, Nothing)
             e.Handled = True
         End If
 
@@ -848,13 +832,10 @@ Public Class Form1
     End Sub
 
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        Dim tmp As MouseEventArgs
         ' Enter is taken here and acts as "=". The key is then still passed on to the base
         ' handling.
         If keyData = Keys.Enter Then
-            Dim tmpObj As Object
-            tmpObj = Me.CustomLabel17
-            Me.CalcRes_Click(tmpObj, tmp)
+            Me.CalcRes_Click(Me.CustomLabel17, Nothing)
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function
@@ -908,7 +889,6 @@ Public Class Form1
     Private Sub CustomLabel1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomLabel29.MouseUp, CustomLabel23.MouseUp, CustomLabel22.MouseUp, CustomLabel21.MouseUp, CustomLabel20.MouseUp, CustomLabel19.MouseUp, CustomLabel18.MouseUp, CustomLabel17.MouseUp, CustomLabel16.MouseUp, CustomLabel15.MouseUp, CustomLabel14.MouseUp, CustomLabel13.MouseUp, CustomLabel11.MouseUp, CustomLabel12.MouseUp, CustomLabel10.MouseUp, CustomLabel9.MouseUp, CustomLabel8.MouseUp, CustomLabel7.MouseUp, CustomLabel6.MouseUp, CustomLabel5.MouseUp, CustomLabel4.MouseUp, CustomLabel3.MouseUp, CustomLabel2.MouseUp, CustomLabel1.MouseUp, CustomLabel28.MouseUp, CustomLabel27.MouseUp, CustomLabel26.MouseUp, CustomLabel24.MouseUp
         Dim chosen As CustomLabel
         chosen = sender
-        Dim temp As Color = chosen.BackColor
         ' MouseUp sets fixed colours instead of swapping, which restores the normal look after the
         ' green pressed state from MouseDown.
         chosen.BackColor = Color.FromArgb(0, 0, 160)
@@ -933,7 +913,6 @@ Public Class Form1
     Private Sub CustomLabel1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomLabel29.MouseDown, CustomLabel23.MouseDown, CustomLabel22.MouseDown, CustomLabel21.MouseDown, CustomLabel20.MouseDown, CustomLabel19.MouseDown, CustomLabel18.MouseDown, CustomLabel17.MouseDown, CustomLabel16.MouseDown, CustomLabel15.MouseDown, CustomLabel14.MouseDown, CustomLabel13.MouseDown, CustomLabel11.MouseDown, CustomLabel12.MouseDown, CustomLabel10.MouseDown, CustomLabel9.MouseDown, CustomLabel8.MouseDown, CustomLabel7.MouseDown, CustomLabel6.MouseDown, CustomLabel5.MouseDown, CustomLabel4.MouseDown, CustomLabel3.MouseDown, CustomLabel2.MouseDown, CustomLabel1.MouseDown, CustomLabel28.MouseDown, CustomLabel27.MouseDown, CustomLabel26.MouseDown, CustomLabel24.MouseDown
         Dim chosen As CustomLabel
         chosen = sender
-        Dim temp As Color = chosen.BackColor
         chosen.BackColor = Color.Green
         chosen.BackColor2 = Color.FromArgb(192, 255, 255)
         chosen.Invalidate()
@@ -1009,7 +988,6 @@ Public Class Form1
         ' Opens the same panel with the About text and hides the calendar and Enlarge key.
         CustomPanel1.Visible = True
         LinkLabel2.Visible = True
-        Dim aInfo As String = GetType(Reflection.AssemblyProductAttribute).ToString()
         LinkLabel2.Text = "My DELL AXIM" & vbCrLf & _
                            "CALCULATOR" & vbCrLf & vbCrLf & "Author: Jane Doe" & vbCrLf & _
                            "VB.NET 2003" & vbCrLf & "examplesoft" & vbCrLf & _
