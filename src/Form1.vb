@@ -506,8 +506,7 @@ Public Class Form1
         mOp1 = 0
         mOp2 = 0
         mNumOps = 0
-        ' Zero is Operation.None, the first member of the enum.
-        mLastInput = 0
+        mLastInput = Operation.None
         mOpFlag = ""
         mOpPrev = ""
         lDisplay.Text = "0"
@@ -800,9 +799,8 @@ Public Class Form1
 
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
-        ' Key code 8 is Backspace. This repeats the CalcBS_Click logic because the form handles
-        ' the key itself.
-        If e.KeyCode() = 8 Then
+        ' This repeats the CalcBS_Click logic because the form handles the Backspace key itself.
+        If e.KeyCode = Keys.Back Then
 
             CustomLabel30.Visible = False
 
@@ -823,8 +821,8 @@ Public Class Form1
             e.Handled = True
         End If
 
-        ' Key code 27 is Escape, which does the same full reset as the C key.
-        If e.KeyCode() = 27 Then
+        ' Escape does the same full reset as the C key.
+        If e.KeyCode = Keys.Escape Then
             Reset()
             e.Handled = True
         End If
