@@ -749,25 +749,25 @@ Public Class Form1
 
         ' Typed digits and "." follow the same steps as CalcNum_Click. The display starts again
         ' from "0" when the previous input was not a number.
-        If CStr(e.KeyChar) = "0" Or CStr(e.KeyChar) = "1" Or CStr(e.KeyChar) = "2" Or CStr(e.KeyChar) = "3" Or _
-        CStr(e.KeyChar) = "4" Or CStr(e.KeyChar) = "5" Or CStr(e.KeyChar) = "6" Or CStr(e.KeyChar) = "7" Or CStr(e.KeyChar) = "8" Or CStr(e.KeyChar) = "9" Or CStr(e.KeyChar) = "." Then
+        If e.KeyChar = "0" Or e.KeyChar = "1" Or e.KeyChar = "2" Or e.KeyChar = "3" Or _
+        e.KeyChar = "4" Or e.KeyChar = "5" Or e.KeyChar = "6" Or e.KeyChar = "7" Or e.KeyChar = "8" Or e.KeyChar = "9" Or e.KeyChar = "." Then
             CustomLabel30.Visible = False
             mAllowBackSpace = True
             If mLastInput <> Operation.Operand Then
                 lDisplay.Text = "0"
             End If
-            FormatEditField(CStr(e.KeyChar))
+            FormatEditField(e.KeyChar)
             mLastInput = Operation.Operand
             e.Handled = True
         End If
 
-        If CStr(e.KeyChar) = "%" Then
+        If e.KeyChar = "%" Then
             Percent_Click()
             e.Handled = True
 
         End If
 
-        If CStr(e.KeyChar) = "+" Then
+        If e.KeyChar = "+" Then
             ' The "+" key is passed as the sender so that CalcRes_Click reads the operator from
             ' its Text, exactly as a mouse press would. The event argument is Nothing, which
             ' CalcRes_Click does not read.
@@ -775,22 +775,22 @@ Public Class Form1
             e.Handled = True
         End If
 
-        If CStr(e.KeyChar) = "-" Then
+        If e.KeyChar = "-" Then
             CalcRes_Click(CustomLabel14, Nothing)
             e.Handled = True
         End If
 
-        If CStr(e.KeyChar) = "/" Then
+        If e.KeyChar = "/" Then
             CalcRes_Click(CustomLabel16, Nothing)
             e.Handled = True
         End If
 
-        If CStr(e.KeyChar) = "*" Then
+        If e.KeyChar = "*" Then
             CalcRes_Click(CustomLabel15, Nothing)
             e.Handled = True
         End If
 
-        If CStr(e.KeyChar) = "=" Then
+        If e.KeyChar = "=" Then
             CalcRes_Click(CustomLabel17, Nothing)
             e.Handled = True
         End If
