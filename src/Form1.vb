@@ -58,12 +58,12 @@ Public Class Form1
     ''' <summary>
     ''' Holds the last mouse position in screen coordinates, used for dragging.
     ''' </summary>
-    Private point1 As System.Drawing.Point
+    Private dragPoint As System.Drawing.Point
     ''' <summary>
     ''' Holds the press position in client coordinates, used only to decide whether the press is a
     ''' drag.
     ''' </summary>
-    Private point2 As System.Drawing.Point
+    Private pressPoint As System.Drawing.Point
 
     ' ---------------------------------------------------------
     ' Subroutine CalcBS_Click
@@ -682,8 +682,8 @@ Public Class Form1
         If Control.MouseButtons = System.Windows.Forms.MouseButtons.Left Then
             ' The drag is tracked in screen coordinates because client coordinates move with the
             ' form. Each move shifts the form by the difference from the last screen point.
-            point1 = Me.PointToScreen(New System.Drawing.Point(e.X, e.Y))
-            point2 = New System.Drawing.Point(e.X, e.Y)
+            dragPoint = Me.PointToScreen(New System.Drawing.Point(e.X, e.Y))
+            pressPoint = New System.Drawing.Point(e.X, e.Y)
             ' This box is where Paint draws "Start" at (86, 92). Pressing there toggles the
             ' Calendar and About labels, and pressing anywhere else on the form hides them.
             If (e.X > 82 And e.X < 140 And e.Y > 83 And e.Y < 118) Then
@@ -698,13 +698,13 @@ Public Class Form1
 
     Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         ' The form is dragged only when the press began above y = 84, the strip holding Start, the
-        ' clock and the close key. point2 keeps the press position in client coordinates for this
+        ' clock and the close key. pressPoint keeps the press position in client coordinates for this
         ' test.
-        If point2.Y < 84 And Control.MouseButtons = System.Windows.Forms.MouseButtons.Left Then
-            Dim oldpoint As System.Drawing.Point = point1
-            point1 = Me.PointToScreen(New System.Drawing.Point(e.X, e.Y))
+        If pressPoint.Y < 84 And Control.MouseButtons = System.Windows.Forms.MouseButtons.Left Then
+            Dim oldpoint As System.Drawing.Point = dragPoint
+            dragPoint = Me.PointToScreen(New System.Drawing.Point(e.X, e.Y))
             Try
-                Me.Location = New System.Drawing.Point(Me.Left + (point1.X - oldpoint.X), Me.Top + (point1.Y - oldpoint.Y))
+                Me.Location = New System.Drawing.Point(Me.Left + (dragPoint.X - oldpoint.X), Me.Top + (dragPoint.Y - oldpoint.Y))
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
