@@ -671,11 +671,8 @@ Public Class Form1
             Me.TransparencyKey = newbmp.GetPixel(1, 1)
             resStream.Close()
         End If
-        ' The short time is shown without its AM/PM designator; "10:45 PM" becomes "10:45", and a
-        ' 24-hour "22:45" is left whole.
-        Dim newTime As String = System.DateTime.Now.ToString(System.Globalization.DateTimeFormatInfo.CurrentInfo.ShortTimePattern.Replace("tt", ""))
-        newTime = newTime.Trim()
-        Label2.Text = newTime
+        ' The clock is shown at once in the same format as on each tick.
+        Timer1_Tick(sender, e)
     End Sub
 
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
@@ -733,9 +730,9 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The short time is shown without its AM/PM designator; "10:45 PM" becomes "10:45", and a
+        ' 24-hour "22:45" is left whole.
         Dim newTime As String = System.DateTime.Now.ToString(System.Globalization.DateTimeFormatInfo.CurrentInfo.ShortTimePattern.Replace("tt", ""))
-        ' This is the same trim as at load, so the clock keeps its format on every one-second
-        ' tick.
         newTime = newTime.Trim()
         Label2.Text = newTime
     End Sub
